@@ -95,7 +95,7 @@ Public Partial Class Fenêtre1
 		' DownloadFile with only a URL and a path does not overwrite an existing file, so both
 		' branches below delete Version.txt; a copy left behind would make the next download
 		' throw.
-		Variables._computer.Network.DownloadFile("https://files.example/Version.txt?token_hash=YOUR_TOKEN_HASH&dl=1","" & (Application.StartupPath) & "\Version.txt")
+		Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseVersion"),"" & (Application.StartupPath) & "\Version.txt")
 		
 		
 		' Encoding.Default is the system ANSI code page.
@@ -106,14 +106,14 @@ Public Partial Class Fenêtre1
 			Variables.Version_disponible = Nothing
 			' DeletePermanently skips the Recycle Bin, and OnlyErrorDialogs shows a dialog
 			' only if the delete fails.
-			Variables._computer.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+			FileIO.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 			label1.Text = "VerifWindows est à jour !" & "     http://atelierpixel.example"
 			
 		Else
 			MessageBox.Show("" & "Une nouvelle version de VerifInternet / VerifWindows est diponible !" & Environment.NewLine & "Rendez-vous sur http://atelierpixel.example" & " " & " pour télécharger la derniére version !", "Mise a jour disponible", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 			Variables.Version_actuelle  = ""
 			Variables.Version_disponible = ""
-			Variables._computer.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+			FileIO.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 			label1.Text = "VerifWindows n'est pas à jour ! Rendez-vous sur http://atelierpixel.example"
 		End If
 	End Sub

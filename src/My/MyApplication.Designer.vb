@@ -12,5 +12,9 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.VerifInternet_2.Variables.Fenêtre1
         End Sub
+
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = Global.VerifInternet_2.Variables.Ecran_de_démarrage1
+        End Sub
     End Class
 End Namespace
