@@ -92,10 +92,14 @@ Public Partial Class Fenêtre1
 	Public Sub Fenêtre1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Variables.Version_actuelle  = Variables._manager.Info.Version.ToString
 		
-		' DownloadFile with only a URL and a path does not overwrite an existing file, so both
-		' branches below delete Version.txt; a copy left behind would make the next download
-		' throw.
-		Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseVersion"),"" & (Application.StartupPath) & "\Version.txt")
+		' Both branches below delete Version.txt; the last argument, overwrite, replaces a copy
+		' left behind by an interrupted run. Without network or server, the check is skipped.
+		Try
+			Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseVersion"),"" & (Application.StartupPath) & "\Version.txt", "", "", False, 100000, True)
+		Catch ex As System.Net.WebException
+			label1.Text = "VerifWindows n'a pas pu vérifier sa version !"
+			Exit Sub
+		End Try
 		
 		
 		' Encoding.Default is the system ANSI code page.

@@ -20,11 +20,6 @@ Public Class TestsFenetre1
 		Return Messages(fenetre, AddressOf bouton.PerformClick, lire)
 	End Function
 
-	Public Sub New()
-		' Un essai qui a échoué a pu laisser Version.txt, que DownloadFile n'écrase pas.
-		IO.File.Delete(fichierVersion)
-	End Sub
-
 	Public Sub Dispose() Implements IDisposable.Dispose
 		fenetre?.Dispose()
 	End Sub
@@ -58,6 +53,8 @@ Public Class TestsFenetre1
 	End Sub
 
 	<Fact> Public Sub MiseAJour_MemeVersion_DitAJour()
+		' Un Version.txt laissé par une exécution interrompue est remplacé par le téléchargement.
+		IO.File.WriteAllText(fichierVersion, "9.9.9.9")
 		Ouvrir()
 		Assert.StartsWith("VerifWindows est à jour !", fenetre.label1.Text)
 		Assert.False(IO.File.Exists(fichierVersion))
@@ -67,6 +64,12 @@ Public Class TestsFenetre1
 		Assert.Equal({"Informations :", "Mise a jour disponible"}, Ouvrir("9.9.9.9"))
 		Assert.StartsWith("VerifWindows n'est pas à jour !", fenetre.label1.Text)
 		Assert.False(IO.File.Exists(fichierVersion))
+	End Sub
+
+	<Fact> Public Sub MiseAJour_ServeurInjoignable_LeDitSansErreur()
+		fenetre = Variables.Fenêtre1
+		Assert.Equal({"Informations :"}, Messages(fenetre, AddressOf fenetre.Show))
+		Assert.Equal("VerifWindows n'a pas pu vérifier sa version !", fenetre.label1.Text)
 	End Sub
 
 	<Fact> Public Sub Connexion_AvanceLaBarreEtMontreLaReponse()
