@@ -19,7 +19,7 @@ Public Partial Class Fenêtre1
 	Public Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		
 		Variables.version = Variables._manager.Info.Version.ToString
-		MessageBox.Show("VerifInternet " & Variables.version & " " & Environment.NewLine & "Pour démarrer , cliquez sur OK !" & Environment.NewLine & "", "Informations :", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("VerifInternet " & Variables.version & " " & Environment.NewLine & "Pour démarrer , cliquez sur OK !" & Environment.NewLine, "Informations :", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	
@@ -29,26 +29,26 @@ Public Partial Class Fenêtre1
 		' earlier click.
 		backgroundWorker1.RunWorkerAsync("")
 		MessageBox.Show("Un processus d'arrière-plan à démarrer !" & Environment.NewLine & "Il vas déterminer si vous êtes connectez à internet .","Un processus d'arrière-plan à démarrer !", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
-		' The string is converted to Integer and must stay within Minimum and Maximum, 0 to
-		' 100 by default, or the assignment throws.
-		progressBar1.Value = "25"
+		' The value must stay within Minimum and Maximum, 0 to 100 by default, or the
+		' assignment throws.
+		progressBar1.Value = 25
 		
 		Variables.Pipix_téléchargement = VelerSoftware_GeneralPlugin.IsConnected
 		
 		' Each MessageBox.Show is modal, so the bar only moves on after the user clicks OK.
-		progressBar1.Value = "50"
+		progressBar1.Value = 50
 		' The Boolean is concatenated as the text True or False, which is why the help lines
 		' explain both words.
-		MessageBox.Show("" & (Variables.Pipix_téléchargement) & "" & Environment.NewLine & "" & Environment.NewLine & "Aide : " & Environment.NewLine & "True = connecter à Internet" & Environment.NewLine & "False = pas connecter à Internet", "Vérification d'internet", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
-		progressBar1.Value = "100"
+		MessageBox.Show(Variables.Pipix_téléchargement & Environment.NewLine & Environment.NewLine & "Aide : " & Environment.NewLine & "True = connecter à Internet" & Environment.NewLine & "False = pas connecter à Internet", "Vérification d'internet", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		progressBar1.Value = 100
 		MessageBox.Show("Terminer", "VerifInternet", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
-		progressBar1.Value = "0"
+		progressBar1.Value = 0
 	End Sub
 	
 	
 	Public Sub button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Variables.windowsversion = Variables._computer.Info.OSVersion
-		MessageBox.Show("" & "Votre version de windows est :" & Environment.NewLine & "" & Variables.windowsversion & "", "Version de Windows", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("Votre version de windows est :" & Environment.NewLine & Variables.windowsversion, "Version de Windows", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	
@@ -59,13 +59,13 @@ Public Partial Class Fenêtre1
 
 	Public Sub button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Variables.windowsnom = Variables._computer.Info.OSFullName
-		MessageBox.Show("" & "Le nom complet de windows est :" & Environment.NewLine & "" & Variables.windowsnom & "", "Nom complet de windows", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("Le nom complet de windows est :" & Environment.NewLine & Variables.windowsnom, "Nom complet de windows", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	
 	Public Sub button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Variables.nomutilisateur = Environment.UserName
-		MessageBox.Show("" & "Votre nom d'utilisateur est :" & Environment.NewLine & "" & Variables.nomutilisateur & "", "Nom d'utilisateur", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("Votre nom d'utilisateur est :" & Environment.NewLine & Variables.nomutilisateur, "Nom d'utilisateur", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	Public Sub button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -77,12 +77,12 @@ Public Partial Class Fenêtre1
 		' Console.NumberLock reads the current toggle state of the key, even in a Windows
 		' Forms program.
 		Variables.verouillagenum = Console.NumberLock
-		MessageBox.Show("" & "Le verrouillage numérique est :" & Environment.NewLine & "" & Variables.verouillagenum & "" & Environment.NewLine & "" & Environment.NewLine & "Aide :" & Environment.NewLine & "False = Désactiver" & Environment.NewLine & "True = Activer", "Verrouillage Numérique", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("Le verrouillage numérique est :" & Environment.NewLine & Variables.verouillagenum & Environment.NewLine & Environment.NewLine & "Aide :" & Environment.NewLine & "False = Désactiver" & Environment.NewLine & "True = Activer", "Verrouillage Numérique", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	Public Sub button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Variables.net = VelerSoftware_GeneralPlugin.GetFrameworkVersion
-		MessageBox.Show("" & "La version du .net framework est :" & Environment.NewLine & "" & Variables.net & "", "Version du framework .net", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+		MessageBox.Show("La version du .net framework est :" & Environment.NewLine & Variables.net, "Version du framework .net", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 	End Sub
 	
 	''' <summary>
@@ -95,7 +95,7 @@ Public Partial Class Fenêtre1
 		' Both branches below delete Version.txt; the last argument, overwrite, replaces a copy
 		' left behind by an interrupted run. Without network or server, the check is skipped.
 		Try
-			Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseVersion"),"" & (Application.StartupPath) & "\Version.txt", "", "", False, 100000, True)
+			Variables._computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("AdresseVersion"),Application.StartupPath & "\Version.txt", "", "", False, 100000, True)
 		Catch ex As System.Net.WebException
 			label1.Text = "VerifWindows n'a pas pu vérifier sa version !"
 			Exit Sub
@@ -103,21 +103,21 @@ Public Partial Class Fenêtre1
 		
 		
 		' Encoding.Default is the system ANSI code page.
-		Variables.Version_disponible = Variables._computer.FileSystem.ReadAllText("" & (Application.StartupPath) & "\Version.txt", System.Text.Encoding.Default)
+		Variables.Version_disponible = Variables._computer.FileSystem.ReadAllText(Application.StartupPath & "\Version.txt", System.Text.Encoding.Default)
 
-		If Variables.Version_disponible = "" & (Variables.Version_actuelle) & "" Then
+		If Variables.Version_disponible = Variables.Version_actuelle Then
 			Variables.Version_actuelle  = Nothing
 			Variables.Version_disponible = Nothing
 			' DeletePermanently skips the Recycle Bin, and OnlyErrorDialogs shows a dialog
 			' only if the delete fails.
-			FileIO.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+			FileIO.FileSystem.DeleteFile(Application.StartupPath & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 			label1.Text = "VerifWindows est à jour !" & "     http://atelierpixel.example"
 			
 		Else
-			MessageBox.Show("" & "Une nouvelle version de VerifInternet / VerifWindows est diponible !" & Environment.NewLine & "Rendez-vous sur http://atelierpixel.example" & " " & " pour télécharger la derniére version !", "Mise a jour disponible", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
+			MessageBox.Show("Une nouvelle version de VerifInternet / VerifWindows est diponible !" & Environment.NewLine & "Rendez-vous sur http://atelierpixel.example" & " " & " pour télécharger la derniére version !", "Mise a jour disponible", System.Windows.Forms.MessageBoxButtons.OK,System.Windows.Forms.MessageBoxIcon.Information)
 			Variables.Version_actuelle  = ""
 			Variables.Version_disponible = ""
-			FileIO.FileSystem.DeleteFile("" & (Application.StartupPath) & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+			FileIO.FileSystem.DeleteFile(Application.StartupPath & "\Version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 			label1.Text = "VerifWindows n'est pas à jour ! Rendez-vous sur http://atelierpixel.example"
 		End If
 	End Sub
